@@ -227,6 +227,220 @@ Partial Public Class Form4
 
     End Sub
 
+    ''' <summary>
+    ''' Layouts of teken_model_wtw: outdoor air along the upper row to the supply, room air back
+    ''' along the lower row to the exhaust, and the recirculation up through kleppen_3.
+    ''' </summary>
+    Private Sub teken_kanalen_wtw()
+
+        ' teken buitenlucht door klep 1 en unit1a naar de wtw
+        x1 = mbuitenunit.Left + mbuitenunit.Width
+        y1 = mbuitenunit.Top + 0.5 * mbuitenunit.Height
+        x2 = kleppen_1.Left
+        y2 = y1
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        x2 = fra_unit1a.Left
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        x2 = fra_wtw_T.Left
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+
+        ' teken wtw door 2b en units 3, 4 en 5
+        x1 = x2
+        x2 = fra_unit2b.Left
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        x2 = munit3.Left
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        x2 = munit4.Left
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        x2 = munit5.Left
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        x2 = fra_unit5.Left + fra_unit5.Width + 20
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+
+        ' teken toevoer naar de ruimte
+        x1 = x2
+        y2 = fra_qm_toev.Top + 0.5 * fra_qm_toev.Height
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        y1 = y2
+        x2 = fra_room.Left + fra_room.Width
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+
+        ' teken ruimte door unit6a en de afvoerzijde van de wtw naar 7b
+        x1 = x2
+        x2 = fra_qm_toev.Left + fra_qm_toev.Width
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        x2 = munit6a.Left + munit6a.Width
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        x2 = fra_wtw_a.Left + fra_wtw_a.Width
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        x2 = fra_unit7b.Left + fra_unit7b.Width
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+
+        ' teken recirculatie door klep 3 naar boven
+        x1 = x2
+        x2 = kleppen_3.Left + 0.5 * kleppen_3.Width
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        y2 = mbuitenunit.Top + 0.5 * mbuitenunit.Height
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+
+        ' teken afvoer door klep 2 naar unit8
+        y2 = y1
+        x2 = kleppen_2.Left + kleppen_2.Width
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        x2 = fra_unit8.Left + fra_unit8.Width
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+
+    End Sub
+
+    ''' <summary>
+    ''' Layout of teken_model_kruisstroom: the outdoor air crosses down through the exchanger to 2b
+    ''' and the units in the lower row; the room air crosses back from 6a in the upper row to 7b.
+    ''' </summary>
+    Private Sub teken_kanalen_kruisstroom()
+
+        ' teken buitenlucht door klep 1 naar unit1a
+        x1 = mbuitenunit.Left + mbuitenunit.Width
+        y1 = mbuitenunit.Top + 0.5 * mbuitenunit.Height
+        x2 = kleppen_1.Left
+        y2 = y1
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        x2 = fra_unit1a.Left
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+
+        ' teken unit1a schuin door de kruisstroomwisselaar naar 2b
+        x1 = x2
+        x2 = fra_unit2b.Left
+        y2 = fra_unit2b.Top + 0.5 * fra_unit2b.Height
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+
+        ' teken 2b door units 3, 4 en 5
+        x1 = x2
+        y1 = y2
+        x2 = munit3.Left
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        x2 = munit4.Left
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        x2 = munit5.Left
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        x2 = fra_unit5.Left + fra_unit5.Width + 20
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+
+        ' teken toevoer naar de ruimte
+        x1 = x2
+        y2 = fra_qm_toev.Top + 0.5 * fra_qm_toev.Height
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        y1 = y2
+        x2 = fra_room.Left + fra_room.Width
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+
+        ' teken ruimte door unit6a
+        x1 = x2
+        x2 = fra_qm_toev.Left + fra_qm_toev.Width
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        x2 = munit6a.Left + munit6a.Width
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+
+        ' teken unit6a schuin door de kruisstroomwisselaar naar 7b
+        x1 = x2
+        x2 = fra_unit7b.Left + fra_unit7b.Width
+        y2 = fra_unit7b.Top + 0.5 * fra_unit7b.Height
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+
+        ' teken recirculatie door klep 3 naar boven
+        x1 = x2
+        y1 = y2
+        x2 = kleppen_3.Left + 0.5 * kleppen_3.Width
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        y2 = mbuitenunit.Top + 0.5 * mbuitenunit.Height
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+
+        ' teken afvoer door klep 2 naar unit8
+        y2 = y1
+        x2 = kleppen_2.Left + kleppen_2.Width
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        x2 = fra_unit8.Left + fra_unit8.Width
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+
+    End Sub
+
+    ''' <summary>
+    ''' Layout of teken_model_kantherm, without dampers: outdoor air through the supply side of
+    ''' pbx_kantherm to 2b and the units, room air from 6a back through its exhaust side to unit8.
+    ''' </summary>
+    Private Sub teken_kanalen_kantherm()
+
+        ' teken buitenlucht door de kantherm omhoog naar 2b
+        x1 = mbuitenunit.Left + mbuitenunit.Width
+        y1 = pbx_kantherm.Top + 0.5 * pbx_kantherm.Height
+        x2 = pbx_kantherm.Left + 0.5 * pbx_kantherm.Width
+        y2 = y1
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        y2 = munit3.Top + 0.5 * munit3.Height
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        y1 = y2
+        x2 = fra_unit2b.Left
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+
+        ' teken 2b door units 3, 4 en 5
+        x1 = x2
+        x2 = munit3.Left
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        x2 = munit4.Left
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        x2 = munit5.Left
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        x2 = fra_unit5.Left + fra_unit5.Width + 20
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+
+        ' teken toevoer naar de ruimte
+        x1 = x2
+        y2 = fra_qm_toev.Top + 0.5 * fra_qm_toev.Height
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        y1 = y2
+        x2 = fra_room.Left + fra_room.Width
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+
+        ' teken ruimte door unit6a terug door de kantherm naar unit8
+        x1 = x2
+        x2 = fra_qm_toev.Left + fra_qm_toev.Width
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        x2 = munit6a.Left + munit6a.Width
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        x2 = pbx_kantherm.Left + pbx_kantherm.Width + 5
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        y2 = fra_unit8.Top + 0.5 * fra_unit8.Height
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        y1 = y2
+        x2 = fra_unit8.Left
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+
+    End Sub
+
     Sub wis_frame()
 
         Dim pen1 As New Pen(Color.Black, 2)

@@ -69,7 +69,7 @@ Partial Public Class Form4
                 teken_kanalen_warmtepomp_warmtewisselaar_adiab_koeling()
             Case 8
 
-                teken_kanalen_hemmes_dehumidification_before_heat_cold_regain()
+                teken_kanalen_evmelor_dehumidification_before_heat_cold_regain()
 
         End Select
 

@@ -196,7 +196,7 @@ Partial Public Class Form4
                 Select Case Cbo_wtw_k.SelectedIndex
                     Case 0 ' ----------------------twincoil--------
                         ' Only one equipment picture stays visible for each index.
-                        kruisstroomwisselaar.Visible = False : warmtewiel.Visible = False : kantherm.Visible = False : warmtepomp_3.Visible = False : hemmes.Visible = False
+                        kruisstroomwisselaar.Visible = False : warmtewiel.Visible = False : kantherm.Visible = False : warmtepomp_3.Visible = False : evmelor.Visible = False
                         twincoil.Visible = True
                         ' The ratios compare the supply change with the 6a − 1a span, so they only
                         ' carry meaning when 6a and 1a differ. Example: 1a 5, 2b 15.5 and 6a 20
@@ -214,7 +214,7 @@ Partial Public Class Form4
                         warmtewinst_latent.Text = ""
 
                     Case 1 '-----------------kruisstroomwisselaar---
-                        twincoil.Visible = False : warmtewiel.Visible = False : kantherm.Visible = False : warmtepomp_3.Visible = False : hemmes.Visible = False
+                        twincoil.Visible = False : warmtewiel.Visible = False : kantherm.Visible = False : warmtepomp_3.Visible = False : evmelor.Visible = False
                         kruisstroomwisselaar.Visible = True
                         temperatuurrendement.Text = "Temperature profit  :" & Math.Round((obj_munit2b.temp - obj_munit1a.temp) / (obj_munit6a.temp - obj_munit1a.temp), 2)
                         Vochtrendement.Text = "Humditity profit         :" & Math.Round((obj_munit2b.abs_vocht - obj_munit1a.abs_vocht) / (obj_munit6a.abs_vocht - obj_munit1a.abs_vocht), 2)
@@ -224,7 +224,7 @@ Partial Public Class Form4
                         warmtewinst_latent.Text = ""
 
                     Case 2 '-----------------warmtewiel------------
-                        twincoil.Visible = False : kruisstroomwisselaar.Visible = False : kantherm.Visible = False : warmtepomp_3.Visible = False : hemmes.Visible = False
+                        twincoil.Visible = False : kruisstroomwisselaar.Visible = False : kantherm.Visible = False : warmtepomp_3.Visible = False : evmelor.Visible = False
                         warmtewiel.Visible = True
                         temperatuurrendement.Text = "Temperature profit  :" & Math.Round((obj_munit2b.temp - obj_munit1a.temp) / (obj_munit6a.temp - obj_munit1a.temp), 2)
                         Vochtrendement.Text = "Humditity profit         :" & Math.Round((obj_munit2b.abs_vocht - obj_munit1a.abs_vocht) / (obj_munit6a.abs_vocht - obj_munit1a.abs_vocht), 2)
@@ -238,7 +238,7 @@ Partial Public Class Form4
                         warmtewinst_latent.Text = "Heat Latent             :" & Math.Round((qm_toev_m3 * 1.2 * 1 * (obj_munit2b.enthalpie - obj_munit1a.enthalpie)) - (qm_toev_m3 * 1.2 * 1 * (obj_munit2b.temp - obj_munit1a.temp)), 1)
 
                     Case 3 '------------------kanthermal-------------
-                        twincoil.Visible = False : kruisstroomwisselaar.Visible = False : warmtewiel.Visible = False : warmtepomp_3.Visible = False : hemmes.Visible = False
+                        twincoil.Visible = False : kruisstroomwisselaar.Visible = False : warmtewiel.Visible = False : warmtepomp_3.Visible = False : evmelor.Visible = False
                         kantherm.Visible = True
                         temperatuurrendement.Text = "Temperature profit  :" & Math.Round((obj_munit2b.temp - obj_munit1a.temp) / (obj_munit6a.temp - obj_munit1a.temp), 2)
                         Vochtrendement.Text = "Humditity profit         :" & Math.Round((obj_munit2b.abs_vocht - obj_munit1a.abs_vocht) / (obj_munit6a.abs_vocht - obj_munit1a.abs_vocht), 2)
@@ -250,7 +250,7 @@ Partial Public Class Form4
 
 
             Case 4 '------warmtepomp= tussen unit1 en 7 en de eerste
-                twincoil.Visible = False : kruisstroomwisselaar.Visible = False : warmtewiel.Visible = False : warmtepomp.Visible = False : kantherm.Visible = False : hemmes.Visible = False
+                twincoil.Visible = False : kruisstroomwisselaar.Visible = False : warmtewiel.Visible = False : warmtepomp.Visible = False : kantherm.Visible = False : evmelor.Visible = False
                 warmtepomp_3.Visible = True
                 ' For the heat pump indices the efficiency and gain labels are cleared, because
                 ' they are not calculated there.
@@ -342,7 +342,7 @@ Partial Public Class Form4
                 End With
 
             Case 5 '--------------warmtepomp=tussen unit6a en unit2b en 1a--------------------
-                twincoil.Visible = False : kruisstroomwisselaar.Visible = False : warmtewiel.Visible = False : warmtepomp.Visible = False : kantherm.Visible = False : hemmes.Visible = False
+                twincoil.Visible = False : kruisstroomwisselaar.Visible = False : warmtewiel.Visible = False : warmtepomp.Visible = False : kantherm.Visible = False : evmelor.Visible = False
                 warmtepomp_3.Visible = True
                 temperatuurrendement.Text = ""
                 Vochtrendement.Text = ""
@@ -554,7 +554,7 @@ Partial Public Class Form4
                 End With
 
             Case 6 '-------------warmtepomp in buitenlucht 1,2a,2b tem4a,5a,5b--------------
-                twincoil.Visible = False : kruisstroomwisselaar.Visible = False : warmtewiel.Visible = False : warmtepomp.Visible = False : kantherm.Visible = False : hemmes.Visible = False
+                twincoil.Visible = False : kruisstroomwisselaar.Visible = False : warmtewiel.Visible = False : warmtepomp.Visible = False : kantherm.Visible = False : evmelor.Visible = False
                 warmtepomp_3.Visible = True
                 temperatuurrendement.Text = ""
                 Vochtrendement.Text = ""
@@ -865,7 +865,7 @@ Partial Public Class Form4
                 End With
 
             Case 7 '-------------warmtepomp in buitenlucht 1,2a,2b tem4a,5a,5b--------------------
-                twincoil.Visible = False : kruisstroomwisselaar.Visible = False : warmtewiel.Visible = False : warmtepomp.Visible = False : kantherm.Visible = False : hemmes.Visible = False
+                twincoil.Visible = False : kruisstroomwisselaar.Visible = False : warmtewiel.Visible = False : warmtepomp.Visible = False : kantherm.Visible = False : evmelor.Visible = False
                 warmtepomp_3.Visible = True
                 temperatuurrendement.Text = ""
                 Vochtrendement.Text = ""
@@ -1261,7 +1261,7 @@ Partial Public Class Form4
 
             Case 8
                 twincoil.Visible = False : kruisstroomwisselaar.Visible = False : warmtewiel.Visible = False : warmtepomp.Visible = False : kantherm.Visible = False : warmtepomp_3.Visible = False
-                hemmes.Visible = True
+                evmelor.Visible = True
                 temperatuurrendement.Text = ""
                 Vochtrendement.Text = ""
                 Enthalpierendement.Text = ""

@@ -1,0 +1,44 @@
+''' <summary>
+''' Info window on the twincoil recovery type, opened by Form4's Info button.
+''' </summary>
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Public Class info_twincoil
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.SuspendLayout()
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Location = New System.Drawing.Point(8, 8)
+        Me.TextBox1.Multiline = True
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.TextBox1.Size = New System.Drawing.Size(432, 264)
+        Me.TextBox1.TabIndex = 0
+        Me.TextBox1.Text = "A twincoil (run-around coil) has one coil in the exhaust air and one in the supply air, joined by a pumped water circuit." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "Heat moves from the warmer air stream to the colder one; no moisture crosses over, so the supply air keeps the moisture of the mixed air 1a." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "The wtw slider is the temperature efficiency: the supply air 2b rises by that share of the difference between room air 6a and mixed air 1a, and the exhaust air 7a falls by the same amount." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "When the exhaust air is cooled below its dew point, water condenses and the exhaust side is kept on the saturation line."
+        '
+        'info_twincoil
+        '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.ClientSize = New System.Drawing.Size(448, 280)
+        Me.Controls.Add(Me.TextBox1)
+        Me.Name = "info_twincoil"
+        Me.Text = "Twincoil"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+End Class
