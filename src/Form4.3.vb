@@ -123,7 +123,7 @@ Partial Public Class Form4
         'waarde tbv qm*/
         '--------------------
         Lbl_UNIT6a_T.Text = hsb_unit6_t.Value / 10 & " 'C"
-        Lbl_UNIT6a_rv.Text = hsb_unit6_rv.Value / 10 & " 'C"
+        Lbl_UNIT6a_rv.Text = hsb_unit6_rv.Value & " %"
 
 
         qm_toev = hsb_flow.Value / 10

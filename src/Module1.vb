@@ -53,6 +53,8 @@ Public Module Module1
                 Case 2 : scherm = New Form7
                 Case Else : scherm = New Form5
             End Select
+            scherm.StartPosition = FormStartPosition.Manual
+            scherm.Left = Screen.PrimaryScreen.WorkingArea.Right - scherm.Width
             scherm.Show()
         End If
         Application.Run(New Form4)
