@@ -233,7 +233,7 @@ Partial Public Class Form4
     ''' </summary>
     Private Sub teken_kanalen_wtw()
 
-        ' teken buitenlucht door klep 1 en unit1a naar de wtw
+        ' teken buitenlucht door klep 1 en unit1a naar de wtw en 2b
         x1 = mbuitenunit.Left + mbuitenunit.Width
         y1 = mbuitenunit.Top + 0.5 * mbuitenunit.Height
         x2 = kleppen_1.Left
@@ -245,39 +245,13 @@ Partial Public Class Form4
         x1 = x2
         x2 = fra_wtw_T.Left
         teken_pijl_blauw(munits, x1, y1, x2, y2)
-
-        ' teken wtw door 2b en units 3, 4 en 5
         x1 = x2
         x2 = fra_unit2b.Left
         teken_pijl_blauw(munits, x1, y1, x2, y2)
-        x1 = x2
-        x2 = munit3.Left
-        teken_pijl_blauw(munits, x1, y1, x2, y2)
-        x1 = x2
-        x2 = munit4.Left
-        teken_pijl_blauw(munits, x1, y1, x2, y2)
-        x1 = x2
-        x2 = munit5.Left
-        teken_pijl_blauw(munits, x1, y1, x2, y2)
-        x1 = x2
-        x2 = fra_unit5.Left + fra_unit5.Width + 20
-        teken_pijl_blauw(munits, x1, y1, x2, y2)
 
-        ' teken toevoer naar de ruimte
-        x1 = x2
-        y2 = fra_qm_toev.Top + 0.5 * fra_qm_toev.Height
-        teken_pijl_blauw(munits, x1, y1, x2, y2)
-        y1 = y2
-        x2 = fra_room.Left + fra_room.Width
-        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        teken_kanalen_units_ruimte()
 
-        ' teken ruimte door unit6a en de afvoerzijde van de wtw naar 7b
-        x1 = x2
-        x2 = fra_qm_toev.Left + fra_qm_toev.Width
-        teken_pijl_blauw(munits, x1, y1, x2, y2)
-        x1 = x2
-        x2 = munit6a.Left + munit6a.Width
-        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        ' teken de afvoerzijde van de wtw naar 7b
         x1 = x2
         x2 = fra_wtw_a.Left + fra_wtw_a.Width
         teken_pijl_blauw(munits, x1, y1, x2, y2)
@@ -285,22 +259,7 @@ Partial Public Class Form4
         x2 = fra_unit7b.Left + fra_unit7b.Width
         teken_pijl_blauw(munits, x1, y1, x2, y2)
 
-        ' teken recirculatie door klep 3 naar boven
-        x1 = x2
-        x2 = kleppen_3.Left + 0.5 * kleppen_3.Width
-        teken_pijl_blauw(munits, x1, y1, x2, y2)
-        x1 = x2
-        y2 = mbuitenunit.Top + 0.5 * mbuitenunit.Height
-        teken_pijl_blauw(munits, x1, y1, x2, y2)
-
-        ' teken afvoer door klep 2 naar unit8
-        y2 = y1
-        x2 = kleppen_2.Left + kleppen_2.Width
-        teken_pijl_blauw(munits, x1, y1, x2, y2)
-        x1 = x2
-        x2 = fra_unit8.Left + fra_unit8.Width
-        teken_pijl_blauw(munits, x1, y1, x2, y2)
-
+        teken_kanalen_kleppen()
     End Sub
 
     ''' <summary>
@@ -309,7 +268,7 @@ Partial Public Class Form4
     ''' </summary>
     Private Sub teken_kanalen_kruisstroom()
 
-        ' teken buitenlucht door klep 1 naar unit1a
+        ' teken buitenlucht door klep 1 en unit1a schuin door de kruisstroomwisselaar naar 2b
         x1 = mbuitenunit.Left + mbuitenunit.Width
         y1 = mbuitenunit.Top + 0.5 * mbuitenunit.Height
         x2 = kleppen_1.Left
@@ -318,67 +277,21 @@ Partial Public Class Form4
         x1 = x2
         x2 = fra_unit1a.Left
         teken_pijl_blauw(munits, x1, y1, x2, y2)
-
-        ' teken unit1a schuin door de kruisstroomwisselaar naar 2b
         x1 = x2
         x2 = fra_unit2b.Left
         y2 = fra_unit2b.Top + 0.5 * fra_unit2b.Height
         teken_pijl_blauw(munits, x1, y1, x2, y2)
 
-        ' teken 2b door units 3, 4 en 5
-        x1 = x2
-        y1 = y2
-        x2 = munit3.Left
-        teken_pijl_blauw(munits, x1, y1, x2, y2)
-        x1 = x2
-        x2 = munit4.Left
-        teken_pijl_blauw(munits, x1, y1, x2, y2)
-        x1 = x2
-        x2 = munit5.Left
-        teken_pijl_blauw(munits, x1, y1, x2, y2)
-        x1 = x2
-        x2 = fra_unit5.Left + fra_unit5.Width + 20
-        teken_pijl_blauw(munits, x1, y1, x2, y2)
-
-        ' teken toevoer naar de ruimte
-        x1 = x2
-        y2 = fra_qm_toev.Top + 0.5 * fra_qm_toev.Height
-        teken_pijl_blauw(munits, x1, y1, x2, y2)
-        y1 = y2
-        x2 = fra_room.Left + fra_room.Width
-        teken_pijl_blauw(munits, x1, y1, x2, y2)
-
-        ' teken ruimte door unit6a
-        x1 = x2
-        x2 = fra_qm_toev.Left + fra_qm_toev.Width
-        teken_pijl_blauw(munits, x1, y1, x2, y2)
-        x1 = x2
-        x2 = munit6a.Left + munit6a.Width
-        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        teken_kanalen_units_ruimte()
 
         ' teken unit6a schuin door de kruisstroomwisselaar naar 7b
         x1 = x2
         x2 = fra_unit7b.Left + fra_unit7b.Width
         y2 = fra_unit7b.Top + 0.5 * fra_unit7b.Height
         teken_pijl_blauw(munits, x1, y1, x2, y2)
-
-        ' teken recirculatie door klep 3 naar boven
-        x1 = x2
         y1 = y2
-        x2 = kleppen_3.Left + 0.5 * kleppen_3.Width
-        teken_pijl_blauw(munits, x1, y1, x2, y2)
-        x1 = x2
-        y2 = mbuitenunit.Top + 0.5 * mbuitenunit.Height
-        teken_pijl_blauw(munits, x1, y1, x2, y2)
 
-        ' teken afvoer door klep 2 naar unit8
-        y2 = y1
-        x2 = kleppen_2.Left + kleppen_2.Width
-        teken_pijl_blauw(munits, x1, y1, x2, y2)
-        x1 = x2
-        x2 = fra_unit8.Left + fra_unit8.Width
-        teken_pijl_blauw(munits, x1, y1, x2, y2)
-
+        teken_kanalen_kleppen()
     End Sub
 
     ''' <summary>
@@ -400,8 +313,31 @@ Partial Public Class Form4
         x2 = fra_unit2b.Left
         teken_pijl_blauw(munits, x1, y1, x2, y2)
 
+        teken_kanalen_units_ruimte()
+
+        ' teken terug door de kantherm naar unit8
+        x1 = x2
+        x2 = pbx_kantherm.Left + pbx_kantherm.Width + 5
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        y2 = fra_unit8.Top + 0.5 * fra_unit8.Height
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        y1 = y2
+        x2 = fra_unit8.Left
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+
+    End Sub
+
+    ''' <summary>
+    ''' The run that the three layouts above share. It starts at 2b, where the last segment ended,
+    ''' goes through units 3, 4 and 5, turns to the supply and the room, and comes back through
+    ''' unit 6a, where it ends.
+    ''' </summary>
+    Private Sub teken_kanalen_units_ruimte()
+
         ' teken 2b door units 3, 4 en 5
         x1 = x2
+        y1 = y2
         x2 = munit3.Left
         teken_pijl_blauw(munits, x1, y1, x2, y2)
         x1 = x2
@@ -414,29 +350,42 @@ Partial Public Class Form4
         x2 = fra_unit5.Left + fra_unit5.Width + 20
         teken_pijl_blauw(munits, x1, y1, x2, y2)
 
-        ' teken toevoer naar de ruimte
+        ' teken toevoer naar de ruimte en terug door unit6a
         x1 = x2
         y2 = fra_qm_toev.Top + 0.5 * fra_qm_toev.Height
         teken_pijl_blauw(munits, x1, y1, x2, y2)
         y1 = y2
         x2 = fra_room.Left + fra_room.Width
         teken_pijl_blauw(munits, x1, y1, x2, y2)
-
-        ' teken ruimte door unit6a terug door de kantherm naar unit8
         x1 = x2
         x2 = fra_qm_toev.Left + fra_qm_toev.Width
         teken_pijl_blauw(munits, x1, y1, x2, y2)
         x1 = x2
         x2 = munit6a.Left + munit6a.Width
         teken_pijl_blauw(munits, x1, y1, x2, y2)
+
+    End Sub
+
+    ''' <summary>
+    ''' From 7b, where the last segment ended: the recirculation up through kleppen_3 to the outdoor
+    ''' air, and the exhaust through kleppen_2 to unit8.
+    ''' </summary>
+    Private Sub teken_kanalen_kleppen()
+
+        ' teken recirculatie door klep 3 naar boven
         x1 = x2
-        x2 = pbx_kantherm.Left + pbx_kantherm.Width + 5
+        x2 = kleppen_3.Left + 0.5 * kleppen_3.Width
         teken_pijl_blauw(munits, x1, y1, x2, y2)
         x1 = x2
-        y2 = fra_unit8.Top + 0.5 * fra_unit8.Height
+        y2 = mbuitenunit.Top + 0.5 * mbuitenunit.Height
         teken_pijl_blauw(munits, x1, y1, x2, y2)
-        y1 = y2
-        x2 = fra_unit8.Left
+
+        ' teken afvoer door klep 2 naar unit8
+        y2 = y1
+        x2 = kleppen_2.Left + kleppen_2.Width
+        teken_pijl_blauw(munits, x1, y1, x2, y2)
+        x1 = x2
+        x2 = fra_unit8.Left + fra_unit8.Width
         teken_pijl_blauw(munits, x1, y1, x2, y2)
 
     End Sub
