@@ -46,7 +46,7 @@ Public Module Module1
         End Select
 
         Application.EnableVisualStyles()
-        If Array.IndexOf(args, "help") > 0 Then
+        If Array.IndexOf(args, "help") >= 0 Then
             Dim scherm As Form
             Select Case taal
                 Case 1 : scherm = New Form6
