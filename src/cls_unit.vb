@@ -42,11 +42,12 @@ Public Class cls_unit
         ' interval between dew point and dry bulb.
         Dim laag As Double = Math.Min(dp, temp)
         Dim hoog As Double = temp
-        Dim midden As Double = hoog
+        Dim midden, pws As Double
         Dim i As Integer
         For i = 1 To 40
             midden = 0.5 * (laag + hoog)
-            If enthalpie_van(midden, 622 * verzadigingsdruk(midden) / (luchtdruk - verzadigingsdruk(midden))) > enthalpie Then
+            pws = verzadigingsdruk(midden)
+            If enthalpie_van(midden, 622 * pws / (luchtdruk - pws)) > enthalpie Then
                 hoog = midden
             Else
                 laag = midden
