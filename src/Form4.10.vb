@@ -400,6 +400,7 @@ Partial Public Class Form4
         teken_frame.Clear(Color.White)
 
         teken_frame.Dispose()
+        pen1.Dispose()
 
     End Sub
 
@@ -418,6 +419,7 @@ Partial Public Class Form4
         teken_frame.DrawLine(pen1, x1, y1, x2, y2)
 
         teken_frame.Dispose()
+        pen1.Dispose()
 
     End Sub
     Public Sub teken_lijn_wit(ByVal x1, _
@@ -431,6 +433,7 @@ Partial Public Class Form4
         teken_frame.DrawLine(pen1, x1, y1, x2, y2)
 
         teken_frame.Dispose()
+        pen1.Dispose()
 
     End Sub
 
@@ -445,6 +448,7 @@ Partial Public Class Form4
         teken_frame.DrawLine(pen1, x1, y1, x2, y2)
 
         teken_frame.Dispose()
+        pen1.Dispose()
 
     End Sub
 
@@ -459,6 +463,7 @@ Partial Public Class Form4
         teken_frame.DrawLine(pen1, x1, y1, x2, y2)
 
         teken_frame.Dispose()
+        pen1.Dispose()
 
     End Sub
     Public Sub teken_lijn_grijs(ByVal x1, _
@@ -472,6 +477,7 @@ Partial Public Class Form4
         teken_frame.DrawLine(pen1, x1, y1, x2, y2)
 
         teken_frame.Dispose()
+        pen1.Dispose()
 
     End Sub
 
@@ -494,6 +500,7 @@ Partial Public Class Form4
         tekening.DrawLine(pen1, x1, y1, x2, y2)
 
         tekening.Dispose()
+        pen1.Dispose()
 
     End Sub
     Public Sub teken_pijl_rood(ByVal teken_frame, _
@@ -511,6 +518,7 @@ Partial Public Class Form4
         tekening.DrawLine(pen1, x1, y1, x2, y2)
 
         tekening.Dispose()
+        pen1.Dispose()
 
     End Sub
     ''' <summary>
@@ -529,6 +537,7 @@ Partial Public Class Form4
         tekening.DrawRectangle(pen1, x1, y1, x2, y2)
 
         tekening.Dispose()
+        pen1.Dispose()
 
     End Sub
 
@@ -545,6 +554,7 @@ Partial Public Class Form4
         tekening.DrawRectangle(pen1, x1, y1, x2, y2)
 
         tekening.Dispose()
+        pen1.Dispose()
 
     End Sub
     ''' <summary>
@@ -562,6 +572,7 @@ Partial Public Class Form4
         tekening.DrawEllipse(pen1, x1, y1, x2, y2)
 
         tekening.Dispose()
+        pen1.Dispose()
 
     End Sub
 

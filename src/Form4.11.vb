@@ -135,7 +135,7 @@ Partial Public Class Form4
     ''' </summary>
     Private Sub hsb_mb_t_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles hsb_mb_t.Scroll
         obj_buiten.temp = hsb_mb_t.Value / 10
-        obj_buiten.berekening(obj_buiten.luchtdruk, obj_buiten.temp, obj_buiten.rel_vocht, obj_buiten.abs_vocht, obj_munit1a.ntb, obj_buiten.enthalpie)
+        obj_buiten.berekening(obj_buiten.luchtdruk, obj_buiten.temp, obj_buiten.rel_vocht, obj_buiten.abs_vocht, obj_buiten.ntb, obj_buiten.enthalpie)
         ' Copied after berekening, so the shared fields take whatever it leaves on obj_buiten.
         luchtbuiten_temperatuur = obj_buiten.temp
         luchtbuiten_luchtdruk = obj_buiten.luchtdruk
@@ -150,7 +150,7 @@ Partial Public Class Form4
     ''' </summary>
     Private Sub hsb_mb_rv_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles hsb_mb_rv.Scroll
         obj_buiten.rel_vocht = hsb_mb_rv.Value / 100
-        obj_buiten.berekening(obj_buiten.luchtdruk, obj_buiten.temp, obj_buiten.rel_vocht, obj_buiten.abs_vocht, obj_munit1a.ntb, obj_buiten.enthalpie)
+        obj_buiten.berekening(obj_buiten.luchtdruk, obj_buiten.temp, obj_buiten.rel_vocht, obj_buiten.abs_vocht, obj_buiten.ntb, obj_buiten.enthalpie)
         tekst_bunit()
     End Sub
 
@@ -162,7 +162,7 @@ Partial Public Class Form4
         obj_buiten.abs_vocht = 0
         ' Pressure drops 1 mbar per 9.6 m, rounded to 0.1 mbar. Example: 960 m gives 913.0 mbar.
         obj_buiten.luchtdruk = Math.Round(1013 - obj_buiten.hoogte / 9.6, 1)
-        obj_buiten.berekening(obj_buiten.luchtdruk, obj_buiten.temp, obj_buiten.rel_vocht, obj_buiten.abs_vocht, obj_munit1a.ntb, obj_buiten.enthalpie)
+        obj_buiten.berekening(obj_buiten.luchtdruk, obj_buiten.temp, obj_buiten.rel_vocht, obj_buiten.abs_vocht, obj_buiten.ntb, obj_buiten.enthalpie)
 
         Me.Text = str_versie & "Mixed_air_units         " & str_hoogte & " " & obj_buiten.hoogte & "  M        " & str_luchtdruk & obj_buiten.luchtdruk & " mBar "
         mpomp.Visible = False
@@ -191,6 +191,7 @@ Partial Public Class Form4
         Dim s As Size = Me.Size
 
         ' Create an image that has the same size as the form.
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
         memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
 
         ' Create a graphics object based on memoryImage and store in
@@ -212,6 +213,8 @@ Partial Public Class Form4
         myGraphics.ReleaseHdc(dc1)
         ' Both device contexts must be released before the Graphics objects are used again.
         memoryGraphics.ReleaseHdc(dc2)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
 
     End Sub ' CaptureScreen
 

@@ -47,6 +47,7 @@ Partial Public Class Form4
             Next
             teken_frame.Dispose()
         Next
+        pen1.Dispose()
     End Sub
 
     Private Sub hsb_kleppen_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles hsb_kleppen.Scroll

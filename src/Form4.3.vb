@@ -74,7 +74,7 @@ Partial Public Class Form4
 
         ' luchtdruk, temp and rel_vocht are the inputs passed to this call, so they must be set
         ' before it.
-        obj_buiten.berekening(obj_buiten.luchtdruk, obj_buiten.temp, obj_buiten.rel_vocht, obj_buiten.abs_vocht, obj_munit1a.ntb, obj_buiten.enthalpie)
+        obj_buiten.berekening(obj_buiten.luchtdruk, obj_buiten.temp, obj_buiten.rel_vocht, obj_buiten.abs_vocht, obj_buiten.ntb, obj_buiten.enthalpie)
 
         'afvoer_unit
         '-----------------------
@@ -489,6 +489,7 @@ Partial Public Class Form4
                 Lbl_mUNIT_3_WAARDE.Left = munit3_pic.Left
                 Lbl_mUNIT_3_W_cop.Visible = False
                 munit3_pic.Width = 32
+                hsb_unit3_w_cop.Visible = False
 
                 Lbl_mUNIT_3_WAARDE.Left = munit3_pic.Left
                 fra_unit3_kw.Visible = False

@@ -136,6 +136,7 @@ Partial Public Class Form4
                 Lbl_mUNIT_4_WAARDE.Left = munit4_pic.Left
                 Lbl_mUNIT_4_W_cop.Visible = False
                 munit4_pic.Width = 32
+                hsb_unit4_w_cop.Visible = False
                 Lbl_mUNIT_4_WAARDE.Left = munit3_pic.Left
                 fra_unit4_kw.Visible = False
 
@@ -301,6 +302,8 @@ Partial Public Class Form4
                 munit5_pic.Image = mleeg.Image
                 obj_munit5b.waarde = 0
                 Lbl_mUNIT_5_WAARDE.Text = ""
+                munit5_pic.Width = 32
+                hsb_unit5_w_cop.Visible = False
                 fra_unit5_kw.Visible = False
 
                 ' An empty stage leaves the slider at zero and disabled, so no user scroll can set

@@ -107,11 +107,11 @@ Partial Public Class Form4
         fra_room.Top = fra_qm_toev.Top
         fra_room.Left = fra_qm_toev.Left + fra_qm_toev.Width + 10
 
-        fra_unit7a.Top = fra_wtw_a.Top
-        fra_unit7a.Left = fra_unit7b.Left + fra_unit7b.Width + 4
-
         fra_unit7b.Top = fra_wtw_a.Top
         fra_unit7b.Left = GroupBox5.Left + GroupBox5.Width + 4
+
+        fra_unit7a.Top = fra_wtw_a.Top
+        fra_unit7a.Left = fra_unit7b.Left + fra_unit7b.Width + 4
 
         fra_unit6b.Left = fra_unit2a.Left
         fra_unit6b.Top = fra_unit7b.Top
@@ -137,8 +137,8 @@ Partial Public Class Form4
         pbx_munit7a_c.Left = fra_wtw_a.Left
         pbx_munit7a_c.Top = fra_wtw_a.Top + fra_wtw_a.Height
 
-        pbx_munit7b_c.Left = fra_wtw_a.Left
-        pbx_munit7b_c.Top = fra_wtw_a.Top + fra_wtw_a.Height
+        pbx_munit7b_c.Left = fra_unit7b.Left
+        pbx_munit7b_c.Top = fra_unit7b.Top + fra_unit7b.Height
 
         pbx_heatpump.Left = fra_unit2b.Left + 0.5 * fra_unit2b.Width - 0.5 * pbx_heatpump.Width
         ' Top is the distance between the lower and upper rows plus 10. With fra_unit6b.Top 300
@@ -190,13 +190,13 @@ Partial Public Class Form4
         fra_unit1a.Left = GroupBox3.Left + GroupBox3.Width + 16
         fra_unit1a.Top = 0.5 * mbuitenunit.Height - 0.5 * fra_unit1a.Height
 
+        munit3.Left = fra_wtw_a.Left + fra_wtw_a.Width + 2 * fra_unit2b.Width + 5
+        munit3.Top = fra_wtw_a.Top
+
         fra_unit2b.Left = munit3.Left - fra_unit2b.Width - 16
         ' Uses fra_wtw_a.Top even though fra_wtw_a is made invisible below, because Top is read
         ' regardless of visibility.
         fra_unit2b.Top = fra_wtw_a.Top
-
-        munit3.Left = fra_wtw_a.Left + fra_wtw_a.Width + 2 * fra_unit2b.Width + 5
-        munit3.Top = fra_wtw_a.Top
 
         fra_unit3.Left = munit3.Left + munit3.Width + 4
         fra_unit3.Top = fra_wtw_a.Top

@@ -283,11 +283,11 @@ Partial Public Class Form4
 
 
         fra_unit2b.Top = 110
-        fra_unit2b.Left = fra_unit2a.Left
         ' Drops 2a below 2b, leaving room for 2b's picture, its label and 10 px (2b at 110 with
         ' height 80, a 30 px picture and a 15 px label gives 245).
         fra_unit2a.Top = fra_unit2b.Top + fra_unit2b.Height + pbx_munit2b_c.Height + Lbl_UNIT2b_Con.Height + 10
         fra_unit2a.Left = 0.15 * munits.Width
+        fra_unit2b.Left = fra_unit2a.Left
 
 
         ' Unit 3, munit5 and fra_unit5 share 2a's top, so 2a must be placed first.
@@ -297,7 +297,7 @@ Partial Public Class Form4
         fra_unit4.Top = 110
         fra_unit4.Left = 0.7 * munits.Width
 
-        fra_room.Top = fra_unit4.Top + 0.5 * fra_unit4.Height - 0.5 * fra_qm_toev.Height
+        fra_room.Top = fra_unit4.Top + 0.5 * fra_unit4.Height - 0.5 * fra_room.Height
         fra_room.Left = fra_unit4.Left + fra_unit4.Width + 10
 
 

@@ -57,9 +57,8 @@ Partial Public Class Form4
 
         unit_1_cond = 0 : unit_2a_cond = 0 : unit_2b_cond = 0 : unit_3_cond = 0 : unit_4_cond = 0 : unit_5_cond = 0
         ' Resetting every tick makes a unit with no visible marker add 0 to the total. v_cond and
-        ' v_terug are not reset here. They keep the value from the last tick that set them, and
-        ' that value is still read in the totals for configurations 2 and 3.
-        unit_6_cond = 0 : unit_7a_cond = 0 : unit_7b_cond = 0 : unit_8_cond = 0 : units_cond = 0 'cummulatieve units-condensatie
+        ' v_terug, which configurations 2 and 3 drain and return, are reset with them.
+        unit_6_cond = 0 : unit_7a_cond = 0 : unit_7b_cond = 0 : unit_8_cond = 0 : units_cond = 0 : v_cond = 0 : v_terug = 0 'cummulatieve units-condensatie
 
         ' Flipping once per tick makes every marker and animated image swap between its a and b
         ' picture, so one blink takes two ticks.
@@ -324,9 +323,9 @@ Partial Public Class Form4
             Lbl_UNIT8_Con.Visible = False
         End If
         '-----------------------------------------------------------
-        If pbx_munit1_c.Visible = True Or pbx_munit2b_c.Visible = True Or _
+        If pbx_munit1_c.Visible = True Or pbx_munit2a_c.Visible = True Or pbx_munit2b_c.Visible = True Or _
               pbx_munit3_c.Visible = True Or pbx_munit4_c.Visible = True Or pbx_munit5_c.Visible = True _
-             Or pbx_munit7a_c.Visible = True Or pbx_munit8_c.Visible = True Then
+             Or pbx_munit7a_c.Visible = True Or pbx_munit7b_c.Visible = True Or pbx_munit8_c.Visible = True Then
 
             ' A negative gross difference means the unit added moisture. It is cut to 0 so it
             ' cannot lower the total. The labels above still show the unclamped value.
@@ -337,6 +336,7 @@ Partial Public Class Form4
             If unit_4_cond < 0 Then unit_4_cond = 0
             If unit_5_cond < 0 Then unit_5_cond = 0
             If unit_7a_cond < 0 Then unit_7a_cond = 0
+            If unit_7b_cond < 0 Then unit_7b_cond = 0
             If unit_8_cond < 0 Then unit_8_cond = 0
 
         End If
@@ -543,9 +543,7 @@ Partial Public Class Form4
                     End If
 
                     If pbx_munit3_c.Visible = True Then
-                        ' x2 is not set here. It keeps the value left by the blocks before it, so
-                        ' reordering those blocks moves this line's endpoint.
-                        x1 = pbx_munit3_c.Left : y1 = pbx_munit3_c.Top + pbx_munit3_c.Height + 2 : y2 = y1
+                        x1 = pbx_munit3_c.Left : x2 = munits.Width - 8 : y1 = pbx_munit3_c.Top + pbx_munit3_c.Height + 2 : y2 = y1
                         teken_lijn_blauw(x1, y1, x2, y2)
                     End If
 

@@ -20,6 +20,8 @@ Public Class Form4Tests
             Assert.True(obj_buiten.abs_vocht > vocht_op_zeeniveau)
             Assert.Equal(Math.Round(obj_buiten.abs_vocht, 1) & " g/kg", f.lbl_mbUNIT_abs.Text)
             Assert.Equal("50 %", f.lbl_mbUNIT_rv.Text)
+            ' The outdoor air's own wet-bulb temperature, between freezing and its dry bulb.
+            Assert.InRange(obj_buiten.ntb, 0.1F, obj_buiten.temp)
         End Using
     End Sub
 
@@ -132,6 +134,31 @@ Public Class Form4Tests
         End Using
     End Sub
 
+    ' Humid room air condenses in the exhaust of the heat wheel; after drying it and changing the
+    ' layout, no condensation is left in the total or returned to the supply air.
+    <Fact>
+    Sub Afgevoerde_en_teruggevoerde_condensatie_verdwijnen_met_de_markering()
+        Using f = NieuwForm4()
+            f.Cbo_wtw_k.SelectedIndex = 2
+            f.hsb_unit6_rv.Value = 95
+            Roep(f, "hsb_unit6_Scroll")
+            Roep(f, "Timer1_Tick")
+            Roep(f, "Timer2_Tick")
+            Roep(f, "Timer2_Tick")
+            Assert.True(f.pbx_munit7b_c.Visible)
+            Assert.True(Val(f.Lbl_UNIT7b_Con.Text) > 0)
+
+            f.hsb_unit6_rv.Value = 30
+            Roep(f, "hsb_unit6_Scroll")
+            f.Cbo_wtw_k.SelectedIndex = 3
+            Roep(f, "Timer1_Tick")
+            Roep(f, "Timer2_Tick")
+            Assert.Equal("", f.Lbl_UNITs_Con.Text)
+            Roep(f, "Timer1_Tick")
+            Assert.Equal(f.obj_munit1a.abs_vocht, f.obj_munit2b.abs_vocht)
+        End Using
+    End Sub
+
     <Fact>
     Sub Schalen_houdt_de_breedte_van_de_units()
         Using f = NieuwForm4()
@@ -140,6 +167,25 @@ Public Class Form4Tests
             Assert.Equal(CInt(f.munits.Width / 16), f.fra_unit3.Width)
             Assert.Equal(CInt(f.munits.Width / 11), f.munit3.Width)
             Assert.Equal(CInt(f.munits.Width / 11), f.fra_room.Width)
+        End Using
+    End Sub
+
+    ' Each layout is placed right after another layout moved the frames it builds on.
+    <Fact>
+    Sub Opstellingen_plaatsen_units_na_een_andere_opstelling()
+        Using f = NieuwForm4()
+            f.Cbo_wtw_k.SelectedIndex = 6
+            f.Cbo_wtw_k.SelectedIndex = 1
+            Assert.Equal(f.munit3.Left - f.fra_unit2b.Width - 16, f.fra_unit2b.Left)
+
+            f.Cbo_wtw_k.SelectedIndex = 0
+            Assert.Equal(f.fra_unit7b.Left + f.fra_unit7b.Width + 4, f.fra_unit7a.Left)
+            Assert.Equal(f.fra_unit7b.Left, f.pbx_munit7b_c.Left)
+            Assert.Equal(f.fra_unit7b.Bottom, f.pbx_munit7b_c.Top)
+            Assert.Equal(f.pbx_munit7b_c.Left, f.Lbl_UNIT7b_Con.Left)
+
+            f.Cbo_wtw_k.SelectedIndex = 8
+            Assert.Equal(f.fra_unit2a.Left, f.fra_unit2b.Left)
         End Using
     End Sub
 
