@@ -26,7 +26,7 @@ Partial Public Class Form4
 
         ' The flows follow the new damper position as they follow the flow slider.
         hsb_flow_Scroll_1(hsb_flow, Nothing)
-        lbl_klep_servo.Text = CInt(100 - hsb_kleppen.Value) & "%"
+        lbl_klep_servo.Text = (100 - hsb_kleppen.Value) & "%"
 
         For Each klep In New GroupBox() {kleppen_1, kleppen_2, kleppen_3}
             teken_frame = klep.CreateGraphics

@@ -113,7 +113,7 @@ Partial Public Class Form4
         wtw_rendement = Hsb_wtw_w.Value
         ' hsb_kleppen is the recirculation percentage, so the servo label shows the outdoor share.
         ' Example: 30 gives 70%.
-        lbl_klep_servo.Text = CInt(100 - hsb_kleppen.Value) & "%"
+        lbl_klep_servo.Text = (100 - hsb_kleppen.Value) & "%"
         lbl_wtw_waarde.Text = wtw_rendement
 
         '-----------------------------------------------------------------------
@@ -353,7 +353,7 @@ Partial Public Class Form4
             Case 0 'koelen
 
                 obj_munit3b.status = "koelen"
-                munit3_pic.Left = CInt(0.5 * munit3.Width - 0.5 * munit3_pic.Width)
+                munit3_pic.Left = 0.5 * munit3.Width - 0.5 * munit3_pic.Width
 
 
                 munit3_pic.Image = mkoelen.Image
@@ -378,7 +378,7 @@ Partial Public Class Form4
 
             Case 1 'verwarmen
                 obj_munit3b.status = "verwarmen"
-                munit3_pic.Left = CInt(0.5 * munit3.Width - 0.5 * munit3_pic.Width)
+                munit3_pic.Left = 0.5 * munit3.Width - 0.5 * munit3_pic.Width
 
                 munit3_pic.Image = mverwarmen.Image
                 hsb_unit3_w.Enabled = True
@@ -402,7 +402,7 @@ Partial Public Class Form4
             ' the default of 1 gives 0.1 g/kg.
             Case 2, 3 'bevochtigen
                 obj_munit3b.status = "bevochtigen"
-                munit3_pic.Left = CInt(0.5 * munit3.Width - 0.5 * munit3_pic.Width)
+                munit3_pic.Left = 0.5 * munit3.Width - 0.5 * munit3_pic.Width
 
                 munit3_pic.Image = mbevochtigen.Image
                 hsb_unit3_w.Enabled = True
@@ -423,7 +423,7 @@ Partial Public Class Form4
 
             Case 4 ' ventilator
                 obj_munit3b.status = "ventilator"
-                munit3_pic.Left = CInt(0.5 * munit3.Width - 0.5 * munit3_pic.Width)
+                munit3_pic.Left = 0.5 * munit3.Width - 0.5 * munit3_pic.Width
 
                 munit3_pic.Image = mventilator.Image
                 hsb_unit3_w.Enabled = True
@@ -461,7 +461,7 @@ Partial Public Class Form4
                 munit3_pic.Width = 64
                 ' Centring happens after the width becomes 64, so the wider image is the one
                 ' centred. Example: if munit3 is 100 wide, Left is 50 - 32 = 18.
-                munit3_pic.Left = CInt(0.5 * munit3.Width - 0.5 * munit3_pic.Width)
+                munit3_pic.Left = 0.5 * munit3.Width - 0.5 * munit3_pic.Width
                 With hsb_unit3_w
                     .Enabled = True
                     .Visible = True
@@ -480,7 +480,7 @@ Partial Public Class Form4
 
             Case 6 'leeg
                 obj_munit3b.status = "leeg"
-                munit3_pic.Left = CInt(0.5 * munit3.Width - 0.5 * munit3_pic.Width)
+                munit3_pic.Left = 0.5 * munit3.Width - 0.5 * munit3_pic.Width
                 munit3_pic.Image = mleeg.Image
                 obj_munit3b.waarde = 0
 

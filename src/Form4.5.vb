@@ -72,7 +72,7 @@ Partial Public Class Form4
                     ' Zero efficiency with the slider hidden, so this arrangement draws no
                     ' water-side recovery. The label reads "tw_H2O 0%".
                     tw_v_rend = Hsb_tw_v_rendement.Value
-                    Lbl_tw_v_rend.Text = "tw_H2O " & CStr(tw_v_rend) & "%"
+                    Lbl_tw_v_rend.Text = "tw_H2O " & tw_v_rend & "%"
                 End With
 
                 With lbl_wtw_waarde
@@ -89,7 +89,7 @@ Partial Public Class Form4
                     ' Read back from the slider rather than from the literal, so the slider and
                     ' wtw_rendement always hold the same number.
                     wtw_rendement = Hsb_wtw_w.Value
-                    lbl_wtw_waarde.Text = "wtw: " & CStr(wtw_rendement) & "%"
+                    lbl_wtw_waarde.Text = "wtw: " & wtw_rendement & "%"
 
                 End With
                 ' Drawn last, after every default above is set, so the schematic reflects the new
@@ -131,7 +131,7 @@ Partial Public Class Form4
                     .Visible = False
                     .Value = 0
                     tw_v_rend = Hsb_tw_v_rendement.Value
-                    Lbl_tw_v_rend.Text = "tw_H2O " & CStr(tw_v_rend) & "%"
+                    Lbl_tw_v_rend.Text = "tw_H2O " & tw_v_rend & "%"
                 End With
 
                 With lbl_wtw_waarde
@@ -146,7 +146,7 @@ Partial Public Class Form4
                     .Visible = True
                     .Value = 50
                     wtw_rendement = Hsb_wtw_w.Value
-                    lbl_wtw_waarde.Text = "wtw: " & CStr(wtw_rendement) & "%"
+                    lbl_wtw_waarde.Text = "wtw: " & wtw_rendement & "%"
 
                 End With
 
@@ -212,7 +212,7 @@ Partial Public Class Form4
                     .Value = 80
                     wtw_rendement = Hsb_wtw_w.Value
                     lbl_wtw_waarde.Visible = True
-                    lbl_wtw_waarde.Text = "wtw: " & CStr(wtw_rendement) & "%"
+                    lbl_wtw_waarde.Text = "wtw: " & wtw_rendement & "%"
                 End With
 
                 With Hsb_tw_v_rendement
@@ -221,7 +221,7 @@ Partial Public Class Form4
                     ' recovery.
                     .Value = 50
                     tw_v_rend = Hsb_tw_v_rendement.Value
-                    Lbl_tw_v_rend.Text = "tw_H2O " & CStr(tw_v_rend) & "%"
+                    Lbl_tw_v_rend.Text = "tw_H2O " & tw_v_rend & "%"
                 End With
                 Call teken_model_wtw()
 
@@ -269,14 +269,14 @@ Partial Public Class Form4
                     .Maximum = 100
                     .Value = 90
                     wtw_rendement = Hsb_wtw_w.Value
-                    lbl_wtw_waarde.Text = "wtw: " & CStr(wtw_rendement) & "%"
+                    lbl_wtw_waarde.Text = "wtw: " & wtw_rendement & "%"
                 End With
 
                 With Hsb_tw_v_rendement
                     .Visible = True
                     .Value = 50
                     tw_v_rend = Hsb_tw_v_rendement.Value
-                    Lbl_tw_v_rend.Text = "tw_H2O " & CStr(tw_v_rend) & "%"
+                    Lbl_tw_v_rend.Text = "tw_H2O " & tw_v_rend & "%"
                 End With
                 Call teken_model_kantherm()
                 Call teken_model_kantherm()
@@ -358,7 +358,7 @@ Partial Public Class Form4
                     .Visible = False
                     .Value = 0
                     tw_v_rend = Hsb_tw_v_rendement.Value
-                    Lbl_tw_v_rend.Text = "tw_H2O " & CStr(tw_v_rend) & "%"
+                    Lbl_tw_v_rend.Text = "tw_H2O " & tw_v_rend & "%"
                 End With
 
                 With Hsb_wtw_w_cop
@@ -498,7 +498,7 @@ Partial Public Class Form4
                     .Visible = False
                     .Value = 0
                     tw_v_rend = Hsb_tw_v_rendement.Value
-                    Lbl_tw_v_rend.Text = "tw_H2O " & CStr(tw_v_rend) & "%"
+                    Lbl_tw_v_rend.Text = "tw_H2O " & tw_v_rend & "%"
 
                 End With
 
@@ -512,7 +512,7 @@ Partial Public Class Form4
                     .Maximum = 100
                     .Value = 40
                     wtw_rendement = Hsb_wtw_w.Value
-                    lbl_wtw_waarde.Text = "wtw: " & CStr(wtw_rendement) & "%"
+                    lbl_wtw_waarde.Text = "wtw: " & wtw_rendement & "%"
 
                 End With
 
@@ -604,7 +604,7 @@ Partial Public Class Form4
                     .Visible = False
                     .Value = 0
                     tw_v_rend = Hsb_tw_v_rendement.Value
-                    Lbl_tw_v_rend.Text = "tw_H2O " & CStr(tw_v_rend) & "%"
+                    Lbl_tw_v_rend.Text = "tw_H2O " & tw_v_rend & "%"
 
                 End With
 
@@ -619,7 +619,7 @@ Partial Public Class Form4
                     .Visible = True
                     .Value = 50
                     wtw_rendement = Hsb_wtw_w.Value
-                    lbl_wtw_waarde.Text = "wtw: " & CStr(wtw_rendement) & "%"
+                    lbl_wtw_waarde.Text = "wtw: " & wtw_rendement & "%"
 
                 End With
 
@@ -731,7 +731,7 @@ Partial Public Class Form4
                     .Visible = False
                     .Value = 0
                     tw_v_rend = Hsb_tw_v_rendement.Value
-                    Lbl_tw_v_rend.Text = "tw_H2O " & CStr(tw_v_rend) & "%"
+                    Lbl_tw_v_rend.Text = "tw_H2O " & tw_v_rend & "%"
 
                 End With
 
@@ -746,7 +746,7 @@ Partial Public Class Form4
                     .Visible = True
                     .Value = 50
                     wtw_rendement = Hsb_wtw_w.Value
-                    lbl_wtw_waarde.Text = "wtw: " & CStr(wtw_rendement) & "%"
+                    lbl_wtw_waarde.Text = "wtw: " & wtw_rendement & "%"
 
                 End With
 
@@ -828,7 +828,7 @@ Partial Public Class Form4
                     .Visible = False
                     .Value = 0
                     tw_v_rend = Hsb_tw_v_rendement.Value
-                    Lbl_tw_v_rend.Text = "tw_H2O " & CStr(tw_v_rend) & "%"
+                    Lbl_tw_v_rend.Text = "tw_H2O " & tw_v_rend & "%"
                 End With
 
                 With Hsb_wtw_w_cop
