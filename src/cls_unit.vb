@@ -73,7 +73,7 @@ Public Class cls_unit
         Return 272.62 * l / (22.46 - l)
     End Function
 
-    ' h = 1.006·t + x·(2500.6 + 1.864·t), x in kg/kg; Form4.8.vb inverts this same formula.
+    ' h = 1.006·t + x·(2500.6 + 1.864·t), x in kg/kg; Form4.Calculation.vb inverts this same formula.
     Private Shared Function enthalpie_van(ByVal t As Double, ByVal x As Double) As Double
         Return 1.006 * t + x / 1000 * (2500.6 + 1.864 * t)
     End Function

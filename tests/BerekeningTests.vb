@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class BerekeningTests
 
-    ' Works a state out as Form4.8.vb does: the field to be found is passed as 0.
+    ' Works a state out as Form4.Calculation.vb does: the field to be found is passed as 0.
     Private Function Lucht(ByVal temp As Single, ByVal rel_vocht As Single, Optional ByVal abs_vocht As Single = 0) As cls_unit
         Dim u As New cls_unit With {.temp = temp, .rel_vocht = rel_vocht, .abs_vocht = abs_vocht, .luchtdruk = 1013}
         u.berekening(u.luchtdruk, u.temp, u.rel_vocht, u.abs_vocht, u.ntb, u.enthalpie)
